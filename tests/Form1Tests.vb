@@ -1,0 +1,104 @@
+Imports ArmadaSuppliment
+
+Public Class Form1Tests
+
+    ' Clicks the item; each modal form that opens meanwhile (file dialog, MsgBox, Form2) is closed
+    ' from a timer that ticks inside its modal loop. The last one closed is returned.
+    Private wasModal As Boolean
+
+    Private Function ClickClosingModal(item As ToolStripMenuItem, owner As Form) As Form
+        Dim modal As Form = Nothing
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms
+                                       If f IsNot owner Then
+                                           modal = f
+                                           wasModal = f.Modal
+                                           f.Close()
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        item.PerformClick()
+        timer.Stop()
+        Return modal
+    End Function
+
+    <Fact>
+    Public Sub WindowStartsWithMenusAndIcon()
+        Dim form = Global.ArmadaSuppliment.My.MyProject.Forms.Form1
+        Dim menus = form.MenuStrip1.Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text).ToArray()
+        Assert.Equal(New String() {"File", "ODF", "TechTree", "Sprite", "Help"}, menus)
+        Assert.NotNull(form.Icon)
+        form.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub OpenLoadsFileAndReportsFileThatCannotBeOpened()
+        Dim path = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(path, "unitName = ""ship""" & vbCrLf & "buildTime = 10" & vbCrLf)
+        Using form As New Form1()
+            form.OpenFileDialog1.FileName = path
+            ClickClosingModal(form.OpenToolStripMenuItem, form)
+            Assert.Equal("unitName = ""ship""" & vbCrLf & "buildTime = 10" & vbCrLf, form.txtNote.Text)
+
+            form.OpenFileDialog1.FileName = path & ".missing"
+            Dim message = ClickClosingModal(form.OpenToolStripMenuItem, form)
+            Assert.NotNull(message)
+            Assert.Equal("error opening file.", message.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(message))
+            Assert.Equal("unitName = ""ship""" & vbCrLf & "buildTime = 10" & vbCrLf, form.txtNote.Text)
+        End Using
+        IO.File.Delete(path)
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesTheNote()
+        Dim path = IO.Path.GetTempFileName()
+        Using form As New Form1()
+            form.UnitNameToolStripMenuItem.PerformClick()
+            form.SaveFileDialog1.FileName = path
+            ClickClosingModal(form.SaveToolStripMenuItem, form)
+            Assert.StartsWith("unitName = """, IO.File.ReadAllText(path))
+        End Using
+        IO.File.Delete(path)
+    End Sub
+
+    <Fact>
+    Public Sub CloseClosesTheForm()
+        Dim form As New Form1()
+        form.CloseToolStripMenuItem.PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub InsertItemsAppendToTheNote()
+        Using form As New Form1()
+            form.BuildTimeToolStripMenuItem.PerformClick()
+            form.AddSeperatorToolStripMenuItem1.PerformClick()
+            Assert.Equal("buildTime = //**********************************************************************", form.txtNote.Text)
+            form.txtNote.Text = ""
+            form.IncludeToolStripMenuItem1.PerformClick()
+            form.BattleodfToolStripMenuItem.PerformClick()
+            Assert.Equal("#include ""battle.odf""", form.txtNote.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HelpOpensForm2AsModalDialog()
+        Using form As New Form1()
+            Dim help = ClickClosingModal(form.HelpToolStripMenuItem, form)
+            Assert.IsType(Of Form2)(help)
+            Assert.True(wasModal)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TooltipFromResourcesStandsOnItem()
+        Using form As New Form1()
+            Assert.StartsWith("SPRITE ORDNANCE - ", form.ContainbreachToolStripMenuItem.ToolTipText)
+            Assert.Contains(vbCrLf, form.ContainbreachToolStripMenuItem.ToolTipText)
+        End Using
+    End Sub
+
+End Class
