@@ -51,9 +51,9 @@ Partial Public Class Form1
         If (SaveFileDialog1.FileName <> "") Then
             ' Output mode replaces an existing file's contents instead of appending to them.
             FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output, OpenAccess.Default, OpenShare.Default, -1)
-            ' PrintLine writes the whole text followed by one more line break. A file that is
-            ' opened and saved again gains that extra line ending each time.
-            PrintLine(1, txtNote.Text)
+            ' Print writes the text exactly as it stands, adding no line break, so a file that is
+            ' opened and saved unchanged stays the same.
+            Print(1, txtNote.Text)
             FileClose(1)
         End If
     End Sub

@@ -59,8 +59,19 @@ Public Class Form1Tests
             form.UnitNameToolStripMenuItem.PerformClick()
             form.SaveFileDialog1.FileName = path
             ClickClosingModal(form.SaveToolStripMenuItem, form)
-            Assert.StartsWith("unitName = """, IO.File.ReadAllText(path))
+            Assert.Equal("unitName = """, IO.File.ReadAllText(path))
         End Using
+        ' A file opened and saved unchanged comes back byte for byte the same.
+        Dim original = Text.Encoding.ASCII.GetBytes("unitName = ""ship""" & vbCrLf & "buildTime = 10" & vbCrLf)
+        IO.File.WriteAllBytes(path, original)
+        Using form As New Form1()
+            form.OpenFileDialog1.FileName = path
+            ClickClosingModal(form.OpenToolStripMenuItem, form)
+            form.SaveFileDialog1.FileName = path & ".saved"
+            ClickClosingModal(form.SaveToolStripMenuItem, form)
+            Assert.Equal(original, IO.File.ReadAllBytes(path & ".saved"))
+        End Using
+        IO.File.Delete(path & ".saved")
         IO.File.Delete(path)
     End Sub
 
