@@ -86,6 +86,14 @@ Partial Public Class Form1
         txtNote.Text = txtNote.Text & "classlabel = """
     End Sub
 
+    Private Sub BaseNameToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles BaseNameToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "baseName = """
+    End Sub
+
+    Private Sub ScaleSODToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ScaleSODToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "scaleSOD = "
+    End Sub
+
     Private Sub CargoshipodfToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CargoshipodfToolStripMenuItem.Click
         ' File-name entries write only the name and a closing quote, with no key, no opening quote
         ' and no extension. They are meant to follow a key that ends in an open quote. Used alone
@@ -339,6 +347,171 @@ Partial Public Class Form1
 
     Private Sub Line5ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Line5ToolStripMenuItem.Click
         txtNote.Text = txtNote.Text & "****w5" & vbTab & vbTab & vbTab & "***" & vbTab & "0" & vbTab & "0" & vbTab & "0" & vbTab & "0"
+    End Sub
+
+    Private Sub SpritenodeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SpritenodeToolStripMenuItem.Click
+        ' Template for an emitter's sprite node: node name, emitter name and the node type,
+        ' written like the GUI_GLOBAL lines above, with asterisks for the names.
+        txtNote.Text = txtNote.Text & "*****" & vbTab & "*****" & vbTab & "emitter"
+    End Sub
+
+    Private Sub EmitterToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles EmitterToolStripMenuItem1.Click
+        txtNote.Text = txtNote.Text & "@emitter"
+    End Sub
+
+    Private Sub TypeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles TypeToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "type = "
+    End Sub
+
+    Private Sub PixelToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PixelToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "pixel = "
+    End Sub
+
+    Private Sub SpriteToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles SpriteToolStripMenuItem2.Click
+        txtNote.Text = txtNote.Text & "sprite = """
+    End Sub
+
+    Private Sub ExpansionrateToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ExpansionrateToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "expansion_rate = "
+    End Sub
+
+    Private Sub FiringperiodToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FiringperiodToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "firing_period = "
+    End Sub
+
+    Private Sub LifespanToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles LifespanToolStripMenuItem1.Click
+        txtNote.Text = txtNote.Text & "lifespan = "
+    End Sub
+
+    Private Sub VelocityToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles VelocityToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "velocity = "
+    End Sub
+
+    Private Sub SpreadangleToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SpreadangleToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "spread_angle = "
+    End Sub
+
+    Private Sub ParticlecountToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ParticlecountToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "particle_count = "
+    End Sub
+
+    Private Sub CloudradiusToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CloudradiusToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "cloud_radius = "
+    End Sub
+
+    Private Sub EndemitterToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles EndemitterToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "@end_emitter"
+    End Sub
+
+    Private Sub SPRITEDEFINITIONSToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SPRITEDEFINITIONSToolStripMenuItem.Click
+        ' Template sprite definition: sprite name, texture name, then x, y, width and height.
+        txtNote.Text = txtNote.Text & "*****" & vbTab & "*****" & vbTab & "0" & vbTab & "0" & vbTab & "0" & vbTab & "0"
+    End Sub
+
+    Private Sub SPRITENODEDEFINITIONSToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SPRITENODEDEFINITIONSToolStripMenuItem.Click
+        ' Template node: node name, sprite name, the node type, then the strobe's two timings.
+        txtNote.Text = txtNote.Text & "*****" & vbTab & "*****" & vbTab & "strobe" & vbTab & "0" & vbTab & "0"
+    End Sub
+
+    Private Sub SPRITENODEDEFINITIONSCONSTToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SPRITENODEDEFINITIONSCONSTToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "*****" & vbTab & "*****" & vbTab & "const"
+    End Sub
+
+    Private Sub AnimationToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles AnimationToolStripMenuItem2.Click
+        txtNote.Text = txtNote.Text & "@animation"
+    End Sub
+
+    Private Sub OffsetToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles OffsetToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "offset = "
+    End Sub
+
+    Private Sub AutomaticallyGenerateKeyframesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AutomaticallyGenerateKeyframesToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "# Automatically generate keyframes"
+    End Sub
+
+    Private Sub AutosquareToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AutosquareToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "@auto=square"
+    End Sub
+
+    Private Sub AutorowToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AutorowToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "@auto=row"
+    End Sub
+
+    Private Sub AutocolumnToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AutocolumnToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "@auto=column"
+    End Sub
+
+    Private Sub AutoscalarToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AutoscalarToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "@auto=scalar"
+    End Sub
+
+    Private Sub KeyframesToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles KeyframesToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "@keyframes"
+    End Sub
+
+    Private Sub WeaponLineToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles WeaponLineToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "*****" & vbTab & "*****" & vbTab & "0" & vbTab & "0" & vbTab & "0" & vbTab & "0"
+    End Sub
+
+    Private Sub TextureAnimationToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles TextureAnimationToolStripMenuItem.Click
+        ' As a sprite definition, with the name of its @animation block at the end.
+        txtNote.Text = txtNote.Text & "*****" & vbTab & "*****" & vbTab & "0" & vbTab & "0" & vbTab & "0" & vbTab & "0" & vbTab & "*****"
+    End Sub
+
+    Private Sub AnimationToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles AnimationToolStripMenuItem3.Click
+        txtNote.Text = txtNote.Text & "@animation"
+    End Sub
+
+    Private Sub ColourLinearToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ColourLinearToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "colour linear"
+    End Sub
+
+    Private Sub ColourStepToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ColourStepToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "colour step"
+    End Sub
+
+    Private Sub DrawLinearToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DrawLinearToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "draw linear"
+    End Sub
+
+    Private Sub DrawStepToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DrawStepToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "draw step"
+    End Sub
+
+    Private Sub KeyframesToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles KeyframesToolStripMenuItem1.Click
+        txtNote.Text = txtNote.Text & "@keyframes"
+    End Sub
+
+    Private Sub ToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem2.Click
+        txtNote.Text = txtNote.Text & "0.0"
+    End Sub
+
+    Private Sub ToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem3.Click
+        txtNote.Text = txtNote.Text & "0.0"
+    End Sub
+
+    Private Sub ToolStripMenuItem4_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripMenuItem4.Click
+        txtNote.Text = txtNote.Text & "0.0"
+    End Sub
+
+    Private Sub TextureCustizeAndAnimationToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles TextureCustizeAndAnimationToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "*****" & vbTab & "*****" & vbTab & "0" & vbTab & "0" & vbTab & "0" & vbTab & "0" & vbTab & "*****"
+    End Sub
+
+    Private Sub SpritenodeToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles SpritenodeToolStripMenuItem1.Click
+        txtNote.Text = txtNote.Text & "@sprite_node"
+    End Sub
+
+    Private Sub DamageTextureLineToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DamageTextureLineToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "*****" & vbTab & "*****" & vbTab & "0" & vbTab & "0" & vbTab & "0" & vbTab & "0"
+    End Sub
+
+    Private Sub DamageTextureNodeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DamageTextureNodeToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "*****" & vbTab & "*****" & vbTab & "const"
+    End Sub
+
+    Private Sub DamageTextureNodefirefire2ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DamageTextureNodefirefire2ToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "*****" & vbTab & "*****" & vbTab & "fire"
     End Sub
 
     Private Sub PhysicsToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles PhysicsToolStripMenuItem1.Click
@@ -642,6 +815,46 @@ Partial Public Class Form1
 
     Private Sub AtmosphereTextureNameToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AtmosphereTextureNameToolStripMenuItem.Click
         txtNote.Text = txtNote.Text & "atmosphereTextureName = """
+    End Sub
+
+    Private Sub HitPointsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles HitPointsToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "hitPoints = "
+    End Sub
+
+    Private Sub HitPercentToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles HitPercentToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "hitPercent = "
+    End Sub
+
+    Private Sub MapIconToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MapIconToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "mapIcon = """
+    End Sub
+
+    Private Sub MaxBuildNumbersToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MaxBuildNumbersToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "maxBuildableNumber = "
+    End Sub
+
+    Private Sub ReplaceweaponToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ReplaceweaponToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "replaceweapon = "
+    End Sub
+
+    Private Sub ReplacementclassToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ReplacementclassToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "replacementclass = """
+    End Sub
+
+    Private Sub ReplacementkeepNameToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ReplacementkeepNameToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "replacementkeepName = "
+    End Sub
+
+    Private Sub ReplacementKeepOwnerToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ReplacementKeepOwnerToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "replacementKeepOwner = "
+    End Sub
+
+    Private Sub ReplacementClassPositionToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ReplacementClassPositionToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "replacementClassPosition = "
+    End Sub
+
+    Private Sub ReplacementCreationTypeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ReplacementCreationTypeToolStripMenuItem.Click
+        txtNote.Text = txtNote.Text & "replacementCreationType = "
     End Sub
 #End Region
 End Class

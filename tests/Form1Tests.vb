@@ -112,4 +112,60 @@ Public Class Form1Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SpriteItemsAppendDirectivesKeysAndTemplates()
+        Using form As New Form1()
+            form.EmitterToolStripMenuItem1.PerformClick()
+            form.SpriteToolStripMenuItem2.PerformClick()
+            form.VelocityToolStripMenuItem.PerformClick()
+            form.EndemitterToolStripMenuItem.PerformClick()
+            form.AutosquareToolStripMenuItem.PerformClick()
+            form.ColourLinearToolStripMenuItem.PerformClick()
+            form.ToolStripMenuItem2.PerformClick()
+            Assert.Equal("@emittersprite = ""velocity = @end_emitter@auto=squarecolour linear0.0", form.txtNote.Text)
+            form.txtNote.Text = ""
+            form.SPRITEDEFINITIONSToolStripMenuItem.PerformClick()
+            Assert.Equal("*****" & vbTab & "*****" & vbTab & "0" & vbTab & "0" & vbTab & "0" & vbTab & "0", form.txtNote.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OdfKeyItemsAppendKeys()
+        Using form As New Form1()
+            form.BaseNameToolStripMenuItem.PerformClick()
+            form.AddQuoteMarkToolStripMenuItem.PerformClick()
+            form.ScaleSODToolStripMenuItem.PerformClick()
+            form.MapIconToolStripMenuItem.PerformClick()
+            form.AddQuoteMarkToolStripMenuItem.PerformClick()
+            form.HitPointsToolStripMenuItem.PerformClick()
+            form.ReplacementclassToolStripMenuItem.PerformClick()
+            form.AddQuoteMarkToolStripMenuItem.PerformClick()
+            form.ReplacementCreationTypeToolStripMenuItem.PerformClick()
+            Assert.Equal("baseName = """"scaleSOD = mapIcon = """"hitPoints = replacementclass = """"replacementCreationType = ", form.txtNote.Text)
+        End Using
+    End Sub
+
+    Private Sub CollectLeaves(items As ToolStripItemCollection, leaves As List(Of ToolStripMenuItem))
+        For Each item In items.OfType(Of ToolStripMenuItem)()
+            If item.DropDownItems.Count = 0 Then leaves.Add(item) Else CollectLeaves(item.DropDownItems, leaves)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub EveryInsertItemAppendsText()
+        Using form As New Form1()
+            Dim leaves As New List(Of ToolStripMenuItem)
+            For Each menu In {form.ODFToolStripMenuItem, form.TechTreeToolStripMenuItem, form.SpriteToolStripMenuItem}
+                CollectLeaves(menu.DropDownItems, leaves)
+            Next
+            Dim silent As New List(Of String)
+            For Each item In leaves
+                form.txtNote.Text = ""
+                item.PerformClick()
+                If form.txtNote.Text = "" Then silent.Add(item.Name)
+            Next
+            Assert.True(silent.Count = 0, "No text from: " & String.Join(", ", silent))
+        End Using
+    End Sub
+
 End Class
