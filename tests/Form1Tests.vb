@@ -1,11 +1,9 @@
-Imports ArmadaSuppliment
-
 Public Class Form1Tests
+
+    Private wasModal As Boolean
 
     ' Clicks the item; each modal form that opens meanwhile (file dialog, MsgBox, Form2) is closed
     ' from a timer that ticks inside its modal loop. The last one closed is returned.
-    Private wasModal As Boolean
-
     Private Function ClickClosingModal(item As ToolStripMenuItem, owner As Form) As Form
         Dim modal As Form = Nothing
         Dim timer As New Timer With {.Interval = 100}
