@@ -9,9 +9,8 @@ Partial Public Class Form1
         ' ODF, is the one selected by default. The save dialog uses the same list, so keep both in
         ' step.
         OpenFileDialog1.Filter = "ODF Files (*.ODF)|*.ODF|TechTree Files (*.TT)|*.TT|Sprite Files (*.SPR)|*.SPR"
-        ' The dialog result is not checked. Only the FileName test below decides whether anything
-        ' is loaded.
-        OpenFileDialog1.ShowDialog()
+        ' A cancelled dialog loads nothing, so the note keeps any unsaved edits.
+        If OpenFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         ' A blank FileName means no file has been chosen, so nothing is read.
         If (OpenFileDialog1.FileName <> "") Then
             Try
@@ -45,16 +44,22 @@ Partial Public Class Form1
 
     Private Sub SaveToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveToolStripMenuItem.Click
         SaveFileDialog1.Filter = "ODF Files (*.ODF)|*.ODF|TechTree Files (*.TT)|*.TT|Sprite Files (*.SPR)|*.SPR"
-        ' As with Open, only the FileName test below decides whether anything is written.
-        SaveFileDialog1.ShowDialog()
+        ' As with Open, a cancelled dialog writes nothing.
+        If SaveFileDialog1.ShowDialog() <> System.Windows.Forms.DialogResult.OK Then Exit Sub
         ' With a blank FileName nothing is written.
         If (SaveFileDialog1.FileName <> "") Then
-            ' Output mode replaces an existing file's contents instead of appending to them.
-            FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output, OpenAccess.Default, OpenShare.Default, -1)
-            ' Print writes the text exactly as it stands, adding no line break, so a file that is
-            ' opened and saved unchanged stays the same.
-            Print(1, txtNote.Text)
-            FileClose(1)
+            Try
+                ' Output mode replaces an existing file's contents instead of appending to them.
+                FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output, OpenAccess.Default, OpenShare.Default, -1)
+                ' Print writes the text exactly as it stands, adding no line break, so a file that is
+                ' opened and saved unchanged stays the same.
+                Print(1, txtNote.Text)
+            Catch
+                MsgBox("error saving file.")
+            Finally
+                ' As in Open, file number 1 is closed on both paths so the next Open or Save can use it.
+                FileClose(1)
+            End Try
         End If
     End Sub
 

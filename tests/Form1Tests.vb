@@ -2,20 +2,22 @@ Public Class Form1Tests
 
     Private wasModal As Boolean
 
-    ' Clicks the item; each modal form that opens meanwhile (file dialog, MsgBox, Form2) is closed
-    ' from a timer that ticks inside its modal loop. The last one closed is returned.
-    Private Function ClickClosingModal(item As ToolStripMenuItem, owner As Form) As Form
+    ' Clicks the item; each modal form that opens meanwhile (file dialog, prompt, MsgBox, Form2) is
+    ' answered from a timer that ticks inside its modal loop: for OK its accept button is clicked, as
+    ' a user would, else it closes with the given result. The last one answered is returned.
+    Private Function ClickClosingModal(item As ToolStripMenuItem, owner As Form, Optional result As DialogResult = DialogResult.OK) As Form
         Dim modal As Form = Nothing
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f IsNot owner Then
-                                           modal = f
-                                           wasModal = f.Modal
-                                           f.Close()
-                                           Exit For
-                                       End If
-                                   Next
+                                   Dim top = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f IsNot owner)
+                                   If top Is Nothing OrElse top Is modal Then Return
+                                   modal = top
+                                   wasModal = top.Modal
+                                   If result = DialogResult.OK AndAlso top.AcceptButton IsNot Nothing Then
+                                       top.BeginInvoke(New Action(AddressOf top.AcceptButton.PerformClick))
+                                   Else
+                                       top.DialogResult = result
+                                   End If
                                End Sub
         timer.Start()
         item.PerformClick()
@@ -41,11 +43,19 @@ Public Class Form1Tests
             ClickClosingModal(form.OpenToolStripMenuItem, form)
             Assert.Equal("unitName = ""ship""" & vbCrLf & "buildTime = 10" & vbCrLf, form.txtNote.Text)
 
-            form.OpenFileDialog1.FileName = path & ".missing"
-            Dim message = ClickClosingModal(form.OpenToolStripMenuItem, form)
+            ' A file held open by another program cannot be read.
+            Dim message As Form
+            Using lock As New IO.FileStream(path, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None)
+                message = ClickClosingModal(form.OpenToolStripMenuItem, form)
+            End Using
             Assert.NotNull(message)
             Assert.Equal("error opening file.", message.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(message))
             Assert.Equal("unitName = ""ship""" & vbCrLf & "buildTime = 10" & vbCrLf, form.txtNote.Text)
+
+            ' Open cancelled after an edit keeps the edit.
+            form.txtNote.Text &= "hitPoints = "
+            ClickClosingModal(form.OpenToolStripMenuItem, form, DialogResult.Cancel)
+            Assert.EndsWith("hitPoints = ", form.txtNote.Text)
         End Using
         IO.File.Delete(path)
     End Sub
@@ -58,6 +68,20 @@ Public Class Form1Tests
             form.SaveFileDialog1.FileName = path
             ClickClosingModal(form.SaveToolStripMenuItem, form)
             Assert.Equal("unitName = """, IO.File.ReadAllText(path))
+
+            ' Save cancelled leaves the file as it was.
+            form.HitPointsToolStripMenuItem.PerformClick()
+            ClickClosingModal(form.SaveToolStripMenuItem, form, DialogResult.Cancel)
+            Assert.Equal("unitName = """, IO.File.ReadAllText(path))
+
+            ' A file held open by another program is reported, and the next Save still works.
+            Dim message As Form
+            Using lock As New IO.FileStream(path, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None)
+                message = ClickClosingModal(form.SaveToolStripMenuItem, form)
+            End Using
+            Assert.Equal("error saving file.", message.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(message))
+            ClickClosingModal(form.SaveToolStripMenuItem, form)
+            Assert.Equal("unitName = ""hitPoints = ", IO.File.ReadAllText(path))
         End Using
         ' A file opened and saved unchanged comes back byte for byte the same.
         Dim original = Text.Encoding.ASCII.GetBytes("unitName = ""ship""" & vbCrLf & "buildTime = 10" & vbCrLf)
