@@ -131,7 +131,7 @@ Partial Class Form1
         Me.DilithiumCostToolStripMenuItem.Name = "DilithiumCostToolStripMenuItem"
         Me.DilithiumCostToolStripMenuItem.Size = New System.Drawing.Size(201, 22)
         Me.DilithiumCostToolStripMenuItem.Text = "dilithiumCost"
-        Me.DilithiumCostToolStripMenuItem.ToolTipText = "dilitiumCost = "
+        Me.DilithiumCostToolStripMenuItem.ToolTipText = "dilithiumCost = "
         '
         'MetalCostToolStripMenuItem
         '
@@ -208,7 +208,7 @@ Partial Class Form1
         Me.DamagedScanToolStripMenuItem.Name = "DamagedScanToolStripMenuItem"
         Me.DamagedScanToolStripMenuItem.Size = New System.Drawing.Size(201, 22)
         Me.DamagedScanToolStripMenuItem.Text = "damagedScan"
-        Me.DamagedScanToolStripMenuItem.ToolTipText = "damageScan = "
+        Me.DamagedScanToolStripMenuItem.ToolTipText = "damagedScan = "
         '
         'IsHeroToolStripMenuItem
         '

@@ -262,7 +262,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub HashitpointsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles HashitpointsToolStripMenuItem.Click
-        txtNote.Text = txtNote.Text & "hase_hitpoints = "
+        txtNote.Text = txtNote.Text & "has_hitpoints = "
     End Sub
 
     Private Sub HascrewToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles HascrewToolStripMenuItem.Click
@@ -634,7 +634,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SecondaryBuildItem0ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SecondaryBuildItem0ToolStripMenuItem.Click
-        txtNote.Text = txtNote.Text & "secondaryBuiltItem0 = """
+        txtNote.Text = txtNote.Text & "secondaryBuildItem0 = """
     End Sub
 
     Private Sub BuildAnimationToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles BuildAnimationToolStripMenuItem.Click

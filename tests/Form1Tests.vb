@@ -164,6 +164,13 @@ Public Class Form1Tests
             form.AddQuoteMarkToolStripMenuItem.PerformClick()
             form.ReplacementCreationTypeToolStripMenuItem.PerformClick()
             Assert.Equal("baseName = """"scaleSOD = mapIcon = """"hitPoints = replacementclass = """"replacementCreationType = ", form.txtNote.Text)
+            ' Each key is spelled as its item names it, in the note and in the tooltip.
+            form.txtNote.Text = ""
+            form.HashitpointsToolStripMenuItem.PerformClick()
+            form.SecondaryBuildItem0ToolStripMenuItem.PerformClick()
+            Assert.Equal("has_hitpoints = secondaryBuildItem0 = """, form.txtNote.Text)
+            Assert.Equal("dilithiumCost = ", form.DilithiumCostToolStripMenuItem.ToolTipText)
+            Assert.Equal("damagedScan = ", form.DamagedScanToolStripMenuItem.ToolTipText)
         End Using
     End Sub
 
