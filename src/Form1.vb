@@ -1,6 +1,8 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+#Region "Windows Form Designer generated code "
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -746,4 +748,6 @@ Partial Public Class Form1
         InitializeComponentPart4()
         InitializeComponentPart5()
     End Sub
+
+#End Region
 End Class
