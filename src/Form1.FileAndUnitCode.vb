@@ -2,9 +2,7 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
-        ' The file text is built up in a, and b holds one line at a time.
-        Dim a As String = ""
-        Dim b As String = ""
+        Dim fileText As String = ""
         ' The filter entries are description and pattern pairs separated by bars. The first pair,
         ' ODF, is the one selected by default. The save dialog uses the same list, so keep both in
         ' step.
@@ -21,12 +19,11 @@ Partial Public Class Form1
                     ' LineInput drops each line's terminator, so CRLF is added back after every
                     ' line, including the last one. A loaded text therefore always ends with a
                     ' line break, and the first inserted snippet starts on a new line.
-                    b = LineInput(1)
-                    a = a & b & vbCrLf
+                    fileText = fileText & LineInput(1) & vbCrLf
                 End While
                 ' The text box is only assigned after the whole file has been read. If reading
                 ' fails, the previous text stays as it was.
-                txtNote.Text = a
+                txtNote.Text = fileText
                 ' This enables the text box once a file has loaded successfully. A failed load
                 ' leaves the Enabled state unchanged.
                 txtNote.Enabled = True
