@@ -35,7 +35,7 @@ Partial Class Form1
     Friend WithEvents PododfToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AddBlankLineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WeaponCodeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RaceCodeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WeaponCreatingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AddQuoteMarkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AddSeperatorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -63,8 +63,8 @@ Partial Class Form1
     Friend WithEvents WeaponRedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AddNewWeaponToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AddWaeponHardpointsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AddCriticalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AddShieldHardpointsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddEngineHardpointsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddLifeSupportHardpointsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AddWeaponsHardpointsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AddShieldHardpointsToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AddSensorHardpointsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -78,7 +78,7 @@ Partial Class Form1
     Friend WithEvents SensorsHitPointsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents IncludeToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents PhaserodfToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IncludeToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PhaserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PhotonToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PulseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -88,13 +88,13 @@ Partial Class Form1
     Friend WithEvents UnitBaseCodeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ClasslabelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CraftodfToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ShipclassToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SoundsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EventSelectToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EventSelectToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EventSelectToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EventSelectToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EventSelectToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EventSelectToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EventAcknowledgeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EventAttackToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EventStopToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EventMoveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EventRepairToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AvoidanceClassToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CanAttackPlanetsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PhysicsFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -176,7 +176,7 @@ Partial Class Form1
     Friend WithEvents Line1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Line2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Line3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Line3ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Line4ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Line5ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EMITTERToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SPRITESToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -329,10 +329,10 @@ Partial Class Form1
     Friend WithEvents CanOnlyAttackPlanetsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FreighterSpecificToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ResourcesCanHandleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MaxMetalToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaxDilithiumToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MaxMetalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MaxMetalToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MaxMetalToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaxLatinumToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MaxBiomatterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DilithiumTransferRateToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MetalTransferRateToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LatinumTransferRateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -266,11 +266,11 @@ Partial Public Class Form1
         txtNote.Text = txtNote.Text + "weaponHardpointsx = "
     End Sub
 
-    Private Sub AddCriticalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddCriticalToolStripMenuItem.Click
+    Private Sub AddEngineHardpointsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddEngineHardpointsToolStripMenuItem.Click
         txtNote.Text = txtNote.Text + "enginesTargetHardpoints = "
     End Sub
 
-    Private Sub AddShieldHardpointsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddShieldHardpointsToolStripMenuItem.Click
+    Private Sub AddLifeSupportHardpointsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddLifeSupportHardpointsToolStripMenuItem.Click
         txtNote.Text = txtNote.Text + "lifeSupportTargetHardpoints = "
     End Sub
 
@@ -328,7 +328,7 @@ Partial Public Class Form1
         txtNote.Text = txtNote.Text + "colony.odf" + Chr(34)
     End Sub
 
-    Private Sub PhaserodfToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PhaserodfToolStripMenuItem.Click
+    Private Sub IncludeToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IncludeToolStripMenuItem4.Click
         txtNote.Text = txtNote.Text + "#include " + Chr(34)
     End Sub
 

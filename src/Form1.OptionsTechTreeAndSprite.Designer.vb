@@ -570,7 +570,7 @@ Partial Class Form1
         '
         'WireframeLinesToolStripMenuItem
         '
-        Me.WireframeLinesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Line1ToolStripMenuItem, Me.Line2ToolStripMenuItem, Me.Line3ToolStripMenuItem, Me.Line3ToolStripMenuItem1, Me.Line5ToolStripMenuItem})
+        Me.WireframeLinesToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Line1ToolStripMenuItem, Me.Line2ToolStripMenuItem, Me.Line3ToolStripMenuItem, Me.Line4ToolStripMenuItem, Me.Line5ToolStripMenuItem})
         Me.WireframeLinesToolStripMenuItem.Name = "WireframeLinesToolStripMenuItem"
         Me.WireframeLinesToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
         Me.WireframeLinesToolStripMenuItem.Text = "Wireframe Lines"
@@ -593,11 +593,11 @@ Partial Class Form1
         Me.Line3ToolStripMenuItem.Size = New System.Drawing.Size(113, 22)
         Me.Line3ToolStripMenuItem.Text = "Line 3"
         '
-        'Line3ToolStripMenuItem1
+        'Line4ToolStripMenuItem
         '
-        Me.Line3ToolStripMenuItem1.Name = "Line3ToolStripMenuItem1"
-        Me.Line3ToolStripMenuItem1.Size = New System.Drawing.Size(113, 22)
-        Me.Line3ToolStripMenuItem1.Text = "Line 4"
+        Me.Line4ToolStripMenuItem.Name = "Line4ToolStripMenuItem"
+        Me.Line4ToolStripMenuItem.Size = New System.Drawing.Size(113, 22)
+        Me.Line4ToolStripMenuItem.Text = "Line 4"
         '
         'Line5ToolStripMenuItem
         '

@@ -251,7 +251,7 @@ Partial Class Form1
         '
         'WeaponCodeToolStripMenuItem
         '
-        Me.WeaponCodeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddNewWeaponToolStripMenuItem, Me.AddWaeponHardpointsToolStripMenuItem, Me.ToolStripSeparator1, Me.AddCriticalToolStripMenuItem, Me.AddShieldHardpointsToolStripMenuItem, Me.AddWeaponsHardpointsToolStripMenuItem, Me.AddShieldHardpointsToolStripMenuItem1, Me.AddSensorHardpointsToolStripMenuItem, Me.AddHullHardpointsToolStripMenuItem, Me.AddCriticalHardpointsToolStripMenuItem})
+        Me.WeaponCodeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddNewWeaponToolStripMenuItem, Me.AddWaeponHardpointsToolStripMenuItem, Me.ToolStripSeparator1, Me.AddEngineHardpointsToolStripMenuItem, Me.AddLifeSupportHardpointsToolStripMenuItem, Me.AddWeaponsHardpointsToolStripMenuItem, Me.AddShieldHardpointsToolStripMenuItem1, Me.AddSensorHardpointsToolStripMenuItem, Me.AddHullHardpointsToolStripMenuItem, Me.AddCriticalHardpointsToolStripMenuItem})
         Me.WeaponCodeToolStripMenuItem.Name = "WeaponCodeToolStripMenuItem"
         Me.WeaponCodeToolStripMenuItem.Size = New System.Drawing.Size(205, 22)
         Me.WeaponCodeToolStripMenuItem.Text = "Weapon Code"
@@ -275,19 +275,19 @@ Partial Class Form1
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripSeparator1.Size = New System.Drawing.Size(217, 6)
         '
-        'AddCriticalToolStripMenuItem
+        'AddEngineHardpointsToolStripMenuItem
         '
-        Me.AddCriticalToolStripMenuItem.Name = "AddCriticalToolStripMenuItem"
-        Me.AddCriticalToolStripMenuItem.Size = New System.Drawing.Size(220, 22)
-        Me.AddCriticalToolStripMenuItem.Text = "Add Engine Hardpoints"
-        Me.AddCriticalToolStripMenuItem.ToolTipText = "enginesTargetHardpoints = " & Chr(34)
+        Me.AddEngineHardpointsToolStripMenuItem.Name = "AddEngineHardpointsToolStripMenuItem"
+        Me.AddEngineHardpointsToolStripMenuItem.Size = New System.Drawing.Size(220, 22)
+        Me.AddEngineHardpointsToolStripMenuItem.Text = "Add Engine Hardpoints"
+        Me.AddEngineHardpointsToolStripMenuItem.ToolTipText = "enginesTargetHardpoints = " & Chr(34)
         '
-        'AddShieldHardpointsToolStripMenuItem
+        'AddLifeSupportHardpointsToolStripMenuItem
         '
-        Me.AddShieldHardpointsToolStripMenuItem.Name = "AddShieldHardpointsToolStripMenuItem"
-        Me.AddShieldHardpointsToolStripMenuItem.Size = New System.Drawing.Size(220, 22)
-        Me.AddShieldHardpointsToolStripMenuItem.Text = "Add Life Support Hardpoints"
-        Me.AddShieldHardpointsToolStripMenuItem.ToolTipText = "lifeSupportTargetHardpoints = " & Chr(34)
+        Me.AddLifeSupportHardpointsToolStripMenuItem.Name = "AddLifeSupportHardpointsToolStripMenuItem"
+        Me.AddLifeSupportHardpointsToolStripMenuItem.Size = New System.Drawing.Size(220, 22)
+        Me.AddLifeSupportHardpointsToolStripMenuItem.Text = "Add Life Support Hardpoints"
+        Me.AddLifeSupportHardpointsToolStripMenuItem.ToolTipText = "lifeSupportTargetHardpoints = " & Chr(34)
         '
         'AddWeaponsHardpointsToolStripMenuItem
         '
@@ -366,12 +366,12 @@ Partial Class Form1
         Me.WeaponRedToolStripMenuItem.Text = "weaponRed"
         Me.WeaponRedToolStripMenuItem.ToolTipText = "weaponRed = *.*f"
         '
-        'RaceCodeToolStripMenuItem
+        'WeaponCreatingToolStripMenuItem
         '
-        Me.RaceCodeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ClassLabelsToolStripMenuItem, Me.IncludeToolStripMenuItem2, Me.HitMidifierToolStripMenuItem, Me.FireSoundToolStripMenuItem, Me.HitChanceToolStripMenuItem, Me.RangeToolStripMenuItem, Me.ShotDelayToolStripMenuItem, Me.OrdNameToolStripMenuItem, Me.WpnNameToolStripMenuItem, Me.ToolStripSeparator2, Me.OrdSpecificToolStripMenuItem, Me.CrewModifierToolStripMenuItem1, Me.LightSpecificToolStripMenuItem, Me.LifeSpanToolStripMenuItem, Me.ShotSpeedToolStripMenuItem, Me.SpriteToolStripMenuItem1, Me.ShotColorToolStripMenuItem, Me.RadiusToolStripMenuItem, Me.SpriteDurationToolStripMenuItem, Me.LengthToolStripMenuItem, Me.SpecialEnergyCostToolStripMenuItem})
-        Me.RaceCodeToolStripMenuItem.Name = "RaceCodeToolStripMenuItem"
-        Me.RaceCodeToolStripMenuItem.Size = New System.Drawing.Size(205, 22)
-        Me.RaceCodeToolStripMenuItem.Text = "Weapon Creating"
+        Me.WeaponCreatingToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ClassLabelsToolStripMenuItem, Me.IncludeToolStripMenuItem2, Me.HitMidifierToolStripMenuItem, Me.FireSoundToolStripMenuItem, Me.HitChanceToolStripMenuItem, Me.RangeToolStripMenuItem, Me.ShotDelayToolStripMenuItem, Me.OrdNameToolStripMenuItem, Me.WpnNameToolStripMenuItem, Me.ToolStripSeparator2, Me.OrdSpecificToolStripMenuItem, Me.CrewModifierToolStripMenuItem1, Me.LightSpecificToolStripMenuItem, Me.LifeSpanToolStripMenuItem, Me.ShotSpeedToolStripMenuItem, Me.SpriteToolStripMenuItem1, Me.ShotColorToolStripMenuItem, Me.RadiusToolStripMenuItem, Me.SpriteDurationToolStripMenuItem, Me.LengthToolStripMenuItem, Me.SpecialEnergyCostToolStripMenuItem})
+        Me.WeaponCreatingToolStripMenuItem.Name = "WeaponCreatingToolStripMenuItem"
+        Me.WeaponCreatingToolStripMenuItem.Size = New System.Drawing.Size(205, 22)
+        Me.WeaponCreatingToolStripMenuItem.Text = "Weapon Creating"
         '
         'ClassLabelsToolStripMenuItem
         '

@@ -183,29 +183,23 @@ Partial Public Class Form1
         txtNote.Text = txtNote.Text & "eventSelect = """
     End Sub
 
-    ''' <summary>
-    ''' The key comes from this string, not from the handler or menu item name.
-    ''' EventSelectToolStripMenuItem1 through 5 write eventAcknowledge, eventAttack, eventStop,
-    ''' eventMove and eventRepair. Renaming the menu items does not change the output, and editing a
-    ''' string does not rename its item.
-    ''' </summary>
-    Private Sub EventSelectToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles EventSelectToolStripMenuItem1.Click
+    Private Sub EventAcknowledgeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles EventAcknowledgeToolStripMenuItem.Click
         txtNote.Text = txtNote.Text & "eventAcknowledge = """
     End Sub
 
-    Private Sub EventSelectToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles EventSelectToolStripMenuItem2.Click
+    Private Sub EventAttackToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles EventAttackToolStripMenuItem.Click
         txtNote.Text = txtNote.Text & "eventAttack = """
     End Sub
 
-    Private Sub EventSelectToolStripMenuItem3_Click(sender As System.Object, e As System.EventArgs) Handles EventSelectToolStripMenuItem3.Click
+    Private Sub EventStopToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles EventStopToolStripMenuItem.Click
         txtNote.Text = txtNote.Text & "eventStop = """
     End Sub
 
-    Private Sub EventSelectToolStripMenuItem4_Click(sender As System.Object, e As System.EventArgs) Handles EventSelectToolStripMenuItem4.Click
+    Private Sub EventMoveToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles EventMoveToolStripMenuItem.Click
         txtNote.Text = txtNote.Text & "eventMove = """
     End Sub
 
-    Private Sub EventSelectToolStripMenuItem5_Click(sender As System.Object, e As System.EventArgs) Handles EventSelectToolStripMenuItem5.Click
+    Private Sub EventRepairToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles EventRepairToolStripMenuItem.Click
         txtNote.Text = txtNote.Text & "eventRepair = """
     End Sub
 
@@ -339,9 +333,7 @@ Partial Public Class Form1
         txtNote.Text = txtNote.Text & "****w3" & vbTab & vbTab & vbTab & "***" & vbTab & "0" & vbTab & "0" & vbTab & "0" & vbTab & "0"
     End Sub
 
-    Private Sub Line3ToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles Line3ToolStripMenuItem1.Click
-        ' This handler, Line3ToolStripMenuItem1, writes the w4 line. The output is set by the
-        ' string, not by the item name.
+    Private Sub Line4ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles Line4ToolStripMenuItem.Click
         txtNote.Text = txtNote.Text & "****w4" & vbTab & vbTab & vbTab & "***" & vbTab & "0" & vbTab & "0" & vbTab & "0" & vbTab & "0"
     End Sub
 

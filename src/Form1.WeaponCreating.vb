@@ -620,26 +620,19 @@ Partial Public Class Form1
         txtNote.Text &= "resourcesCanHandle = """
     End Sub
 
-    ''' <summary>
-    ''' Despite the MaxMetal handler name, this item appends maxDilitium. The three numbered
-    ''' MaxMetal items each append a different resource key.
-    ''' </summary>
-    Private Sub MaxMetalToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaxMetalToolStripMenuItem1.Click
+    Private Sub MaxDilithiumToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaxDilithiumToolStripMenuItem.Click
         txtNote.Text &= "maxDilitium = "
     End Sub
 
-    ''' <summary>
-    ''' Only this unnumbered MaxMetal item appends maxMetal itself.
-    ''' </summary>
     Private Sub MaxMetalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaxMetalToolStripMenuItem.Click
         txtNote.Text &= "maxMetal = "
     End Sub
 
-    Private Sub MaxMetalToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaxMetalToolStripMenuItem2.Click
+    Private Sub MaxLatinumToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaxLatinumToolStripMenuItem.Click
         txtNote.Text &= "maxLatinum = "
     End Sub
 
-    Private Sub MaxMetalToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaxMetalToolStripMenuItem3.Click
+    Private Sub MaxBiomatterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaxBiomatterToolStripMenuItem.Click
         txtNote.Text &= "maxBiomatter = "
     End Sub
 

@@ -228,16 +228,16 @@ Partial Class Form1
         '
         'IncludeToolStripMenuItem2
         '
-        Me.IncludeToolStripMenuItem2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PhaserodfToolStripMenuItem, Me.PhaserToolStripMenuItem, Me.PhotonToolStripMenuItem, Me.PulseToolStripMenuItem, Me.PlaseroToolStripMenuItem, Me.PhotonoodfToolStripMenuItem, Me.PulseoodfToolStripMenuItem})
+        Me.IncludeToolStripMenuItem2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.IncludeToolStripMenuItem4, Me.PhaserToolStripMenuItem, Me.PhotonToolStripMenuItem, Me.PulseToolStripMenuItem, Me.PlaseroToolStripMenuItem, Me.PhotonoodfToolStripMenuItem, Me.PulseoodfToolStripMenuItem})
         Me.IncludeToolStripMenuItem2.Name = "IncludeToolStripMenuItem2"
         Me.IncludeToolStripMenuItem2.Size = New System.Drawing.Size(173, 22)
         Me.IncludeToolStripMenuItem2.Text = "#include"
         '
-        'PhaserodfToolStripMenuItem
+        'IncludeToolStripMenuItem4
         '
-        Me.PhaserodfToolStripMenuItem.Name = "PhaserodfToolStripMenuItem"
-        Me.PhaserodfToolStripMenuItem.Size = New System.Drawing.Size(145, 22)
-        Me.PhaserodfToolStripMenuItem.Text = "#include"
+        Me.IncludeToolStripMenuItem4.Name = "IncludeToolStripMenuItem4"
+        Me.IncludeToolStripMenuItem4.Size = New System.Drawing.Size(145, 22)
+        Me.IncludeToolStripMenuItem4.Text = "#include"
         '
         'PhaserToolStripMenuItem
         '
@@ -492,7 +492,7 @@ Partial Class Form1
         '
         'UnitBaseCodeToolStripMenuItem
         '
-        Me.UnitBaseCodeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ClasslabelToolStripMenuItem, Me.ShipclassToolStripMenuItem, Me.ContextSensitiveMenusToolStripMenuItem, Me.FreighterSpecificToolStripMenuItem, Me.ShipclassToolStripMenuItem1, Me.AvoidanceClassToolStripMenuItem, Me.CanAttackPlanetsToolStripMenuItem, Me.PhysicsFileToolStripMenuItem, Me.TrekPhysicsFileToolStripMenuItem, Me.FireballToolStripMenuItem, Me.ShipTypeToolStripMenuItem, Me.KeymapLabelToolStripMenuItem, Me.AiNameToolStripMenuItem, Me.MmaxResourceToolStripMenuItem, Me.ColonistsToolStripMenuItem, Me.CanOnlyAttackPlanetsToolStripMenuItem, Me.BoardingPartyStrengthToolStripMenuItem, Me.SelfDestructToolStripMenuItem1, Me.RecyclesInPlaceToolStripMenuItem})
+        Me.UnitBaseCodeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ClasslabelToolStripMenuItem, Me.SoundsToolStripMenuItem, Me.ContextSensitiveMenusToolStripMenuItem, Me.FreighterSpecificToolStripMenuItem, Me.ShipclassToolStripMenuItem1, Me.AvoidanceClassToolStripMenuItem, Me.CanAttackPlanetsToolStripMenuItem, Me.PhysicsFileToolStripMenuItem, Me.TrekPhysicsFileToolStripMenuItem, Me.FireballToolStripMenuItem, Me.ShipTypeToolStripMenuItem, Me.KeymapLabelToolStripMenuItem, Me.AiNameToolStripMenuItem, Me.MmaxResourceToolStripMenuItem, Me.ColonistsToolStripMenuItem, Me.CanOnlyAttackPlanetsToolStripMenuItem, Me.BoardingPartyStrengthToolStripMenuItem, Me.SelfDestructToolStripMenuItem1, Me.RecyclesInPlaceToolStripMenuItem})
         Me.UnitBaseCodeToolStripMenuItem.Name = "UnitBaseCodeToolStripMenuItem"
         Me.UnitBaseCodeToolStripMenuItem.Size = New System.Drawing.Size(205, 22)
         Me.UnitBaseCodeToolStripMenuItem.Text = "Unit Base Code"
@@ -631,12 +631,12 @@ Partial Class Form1
         Me.UpgradeToolStripMenuItem.Size = New System.Drawing.Size(158, 22)
         Me.UpgradeToolStripMenuItem.Text = "upgrade"
         '
-        'ShipclassToolStripMenuItem
+        'SoundsToolStripMenuItem
         '
-        Me.ShipclassToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EventSelectToolStripMenuItem, Me.EventSelectToolStripMenuItem1, Me.EventSelectToolStripMenuItem2, Me.EventSelectToolStripMenuItem3, Me.EventSelectToolStripMenuItem4, Me.EventSelectToolStripMenuItem5})
-        Me.ShipclassToolStripMenuItem.Name = "ShipclassToolStripMenuItem"
-        Me.ShipclassToolStripMenuItem.Size = New System.Drawing.Size(204, 22)
-        Me.ShipclassToolStripMenuItem.Text = "sounds"
+        Me.SoundsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EventSelectToolStripMenuItem, Me.EventAcknowledgeToolStripMenuItem, Me.EventAttackToolStripMenuItem, Me.EventStopToolStripMenuItem, Me.EventMoveToolStripMenuItem, Me.EventRepairToolStripMenuItem})
+        Me.SoundsToolStripMenuItem.Name = "SoundsToolStripMenuItem"
+        Me.SoundsToolStripMenuItem.Size = New System.Drawing.Size(204, 22)
+        Me.SoundsToolStripMenuItem.Text = "sounds"
         '
         'EventSelectToolStripMenuItem
         '
@@ -644,35 +644,35 @@ Partial Class Form1
         Me.EventSelectToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
         Me.EventSelectToolStripMenuItem.Text = "eventSelect"
         '
-        'EventSelectToolStripMenuItem1
+        'EventAcknowledgeToolStripMenuItem
         '
-        Me.EventSelectToolStripMenuItem1.Name = "EventSelectToolStripMenuItem1"
-        Me.EventSelectToolStripMenuItem1.Size = New System.Drawing.Size(176, 22)
-        Me.EventSelectToolStripMenuItem1.Text = "eventAcknowledge"
+        Me.EventAcknowledgeToolStripMenuItem.Name = "EventAcknowledgeToolStripMenuItem"
+        Me.EventAcknowledgeToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.EventAcknowledgeToolStripMenuItem.Text = "eventAcknowledge"
         '
-        'EventSelectToolStripMenuItem2
+        'EventAttackToolStripMenuItem
         '
-        Me.EventSelectToolStripMenuItem2.Name = "EventSelectToolStripMenuItem2"
-        Me.EventSelectToolStripMenuItem2.Size = New System.Drawing.Size(176, 22)
-        Me.EventSelectToolStripMenuItem2.Text = "eventAttack"
+        Me.EventAttackToolStripMenuItem.Name = "EventAttackToolStripMenuItem"
+        Me.EventAttackToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.EventAttackToolStripMenuItem.Text = "eventAttack"
         '
-        'EventSelectToolStripMenuItem3
+        'EventStopToolStripMenuItem
         '
-        Me.EventSelectToolStripMenuItem3.Name = "EventSelectToolStripMenuItem3"
-        Me.EventSelectToolStripMenuItem3.Size = New System.Drawing.Size(176, 22)
-        Me.EventSelectToolStripMenuItem3.Text = "eventStop"
+        Me.EventStopToolStripMenuItem.Name = "EventStopToolStripMenuItem"
+        Me.EventStopToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.EventStopToolStripMenuItem.Text = "eventStop"
         '
-        'EventSelectToolStripMenuItem4
+        'EventMoveToolStripMenuItem
         '
-        Me.EventSelectToolStripMenuItem4.Name = "EventSelectToolStripMenuItem4"
-        Me.EventSelectToolStripMenuItem4.Size = New System.Drawing.Size(176, 22)
-        Me.EventSelectToolStripMenuItem4.Text = "eventMove"
+        Me.EventMoveToolStripMenuItem.Name = "EventMoveToolStripMenuItem"
+        Me.EventMoveToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.EventMoveToolStripMenuItem.Text = "eventMove"
         '
-        'EventSelectToolStripMenuItem5
+        'EventRepairToolStripMenuItem
         '
-        Me.EventSelectToolStripMenuItem5.Name = "EventSelectToolStripMenuItem5"
-        Me.EventSelectToolStripMenuItem5.Size = New System.Drawing.Size(176, 22)
-        Me.EventSelectToolStripMenuItem5.Text = "eventRepair"
+        Me.EventRepairToolStripMenuItem.Name = "EventRepairToolStripMenuItem"
+        Me.EventRepairToolStripMenuItem.Size = New System.Drawing.Size(176, 22)
+        Me.EventRepairToolStripMenuItem.Text = "eventRepair"
         '
         'ContextSensitiveMenusToolStripMenuItem
         '
@@ -854,7 +854,7 @@ Partial Class Form1
         '
         'FreighterSpecificToolStripMenuItem
         '
-        Me.FreighterSpecificToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ResourcesCanHandleToolStripMenuItem, Me.MaxMetalToolStripMenuItem1, Me.MaxMetalToolStripMenuItem, Me.MaxMetalToolStripMenuItem2, Me.MaxMetalToolStripMenuItem3, Me.DilithiumTransferRateToolStripMenuItem1, Me.MetalTransferRateToolStripMenuItem1, Me.LatinumTransferRateToolStripMenuItem, Me.BiomatterTransferRateToolStripMenuItem1, Me.LatinumsprayhardpointToolStripMenuItem, Me.SpeedFractionCarryingLatinumToolStripMenuItem, Me.ExplosionUnitsPerLatinumToolStripMenuItem})
+        Me.FreighterSpecificToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ResourcesCanHandleToolStripMenuItem, Me.MaxDilithiumToolStripMenuItem, Me.MaxMetalToolStripMenuItem, Me.MaxLatinumToolStripMenuItem, Me.MaxBiomatterToolStripMenuItem, Me.DilithiumTransferRateToolStripMenuItem1, Me.MetalTransferRateToolStripMenuItem1, Me.LatinumTransferRateToolStripMenuItem, Me.BiomatterTransferRateToolStripMenuItem1, Me.LatinumsprayhardpointToolStripMenuItem, Me.SpeedFractionCarryingLatinumToolStripMenuItem, Me.ExplosionUnitsPerLatinumToolStripMenuItem})
         Me.FreighterSpecificToolStripMenuItem.Name = "FreighterSpecificToolStripMenuItem"
         Me.FreighterSpecificToolStripMenuItem.Size = New System.Drawing.Size(204, 22)
         Me.FreighterSpecificToolStripMenuItem.Text = "FreighterSpecific"
@@ -865,11 +865,11 @@ Partial Class Form1
         Me.ResourcesCanHandleToolStripMenuItem.Size = New System.Drawing.Size(231, 22)
         Me.ResourcesCanHandleToolStripMenuItem.Text = "resourcesCanHandle"
         '
-        'MaxMetalToolStripMenuItem1
+        'MaxDilithiumToolStripMenuItem
         '
-        Me.MaxMetalToolStripMenuItem1.Name = "MaxMetalToolStripMenuItem1"
-        Me.MaxMetalToolStripMenuItem1.Size = New System.Drawing.Size(231, 22)
-        Me.MaxMetalToolStripMenuItem1.Text = "maxDilithium"
+        Me.MaxDilithiumToolStripMenuItem.Name = "MaxDilithiumToolStripMenuItem"
+        Me.MaxDilithiumToolStripMenuItem.Size = New System.Drawing.Size(231, 22)
+        Me.MaxDilithiumToolStripMenuItem.Text = "maxDilithium"
         '
         'MaxMetalToolStripMenuItem
         '
@@ -877,17 +877,17 @@ Partial Class Form1
         Me.MaxMetalToolStripMenuItem.Size = New System.Drawing.Size(231, 22)
         Me.MaxMetalToolStripMenuItem.Text = "maxMetal"
         '
-        'MaxMetalToolStripMenuItem2
+        'MaxLatinumToolStripMenuItem
         '
-        Me.MaxMetalToolStripMenuItem2.Name = "MaxMetalToolStripMenuItem2"
-        Me.MaxMetalToolStripMenuItem2.Size = New System.Drawing.Size(231, 22)
-        Me.MaxMetalToolStripMenuItem2.Text = "maxLatinum"
+        Me.MaxLatinumToolStripMenuItem.Name = "MaxLatinumToolStripMenuItem"
+        Me.MaxLatinumToolStripMenuItem.Size = New System.Drawing.Size(231, 22)
+        Me.MaxLatinumToolStripMenuItem.Text = "maxLatinum"
         '
-        'MaxMetalToolStripMenuItem3
+        'MaxBiomatterToolStripMenuItem
         '
-        Me.MaxMetalToolStripMenuItem3.Name = "MaxMetalToolStripMenuItem3"
-        Me.MaxMetalToolStripMenuItem3.Size = New System.Drawing.Size(231, 22)
-        Me.MaxMetalToolStripMenuItem3.Text = "maxBiomatter"
+        Me.MaxBiomatterToolStripMenuItem.Name = "MaxBiomatterToolStripMenuItem"
+        Me.MaxBiomatterToolStripMenuItem.Size = New System.Drawing.Size(231, 22)
+        Me.MaxBiomatterToolStripMenuItem.Text = "maxBiomatter"
         '
         'DilithiumTransferRateToolStripMenuItem1
         '

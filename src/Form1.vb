@@ -85,8 +85,8 @@ Partial Public Class Form1
         Me.AddNewWeaponToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AddWaeponHardpointsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
-        Me.AddCriticalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.AddShieldHardpointsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AddEngineHardpointsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AddLifeSupportHardpointsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AddWeaponsHardpointsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AddShieldHardpointsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.AddSensorHardpointsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -98,7 +98,7 @@ Partial Public Class Form1
         Me.CrewModifierToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.WeaponYellowToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.WeaponRedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.RaceCodeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.WeaponCreatingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ClassLabelsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SpecialWeaponsClassLavToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.WeaponsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -201,7 +201,7 @@ Partial Public Class Form1
         Me.PhotontorpedoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PphaserToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.IncludeToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.PhaserodfToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.IncludeToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
         Me.PhaserToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PhotonToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.PulseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -262,13 +262,13 @@ Partial Public Class Form1
         Me.StarbaseodfToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.TradingstationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.UpgradeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ShipclassToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SoundsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EventSelectToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.EventSelectToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.EventSelectToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.EventSelectToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
-        Me.EventSelectToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
-        Me.EventSelectToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem
+        Me.EventAcknowledgeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.EventAttackToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.EventStopToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.EventMoveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.EventRepairToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ContextSensitiveMenusToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AlertToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CombatToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -300,10 +300,10 @@ Partial Public Class Form1
         Me.RecyclerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.FreighterSpecificToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ResourcesCanHandleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.MaxMetalToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.MaxDilithiumToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.MaxMetalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.MaxMetalToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.MaxMetalToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
+        Me.MaxLatinumToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MaxBiomatterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DilithiumTransferRateToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.MetalTransferRateToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.LatinumTransferRateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -414,7 +414,7 @@ Partial Public Class Form1
         Me.Line1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Line2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Line3ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.Line3ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.Line4ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.Line5ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EMITTERToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SpritenodeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -517,7 +517,7 @@ Partial Public Class Form1
         '
         'ODFToolStripMenuItem
         '
-        Me.ODFToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UntiCodeToolStripMenuItem, Me.WeaponCodeToolStripMenuItem, Me.AICodingToolStripMenuItem, Me.CrewModifierToolStripMenuItem, Me.RaceCodeToolStripMenuItem, Me.UnitBaseCodeToolStripMenuItem, Me.StationOptionsToolStripMenuItem, Me.RepairOptionsToolStripMenuItem, Me.PlanetOptionsToolStripMenuItem, Me.PhysicsToolStripMenuItem, Me.PP125ODFCommandsToolStripMenuItem, Me.AddQuoteMarkToolStripMenuItem, Me.AddSeperatorToolStripMenuItem})
+        Me.ODFToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UntiCodeToolStripMenuItem, Me.WeaponCodeToolStripMenuItem, Me.AICodingToolStripMenuItem, Me.CrewModifierToolStripMenuItem, Me.WeaponCreatingToolStripMenuItem, Me.UnitBaseCodeToolStripMenuItem, Me.StationOptionsToolStripMenuItem, Me.RepairOptionsToolStripMenuItem, Me.PlanetOptionsToolStripMenuItem, Me.PhysicsToolStripMenuItem, Me.PP125ODFCommandsToolStripMenuItem, Me.AddQuoteMarkToolStripMenuItem, Me.AddSeperatorToolStripMenuItem})
         Me.ODFToolStripMenuItem.Name = "ODFToolStripMenuItem"
         Me.ODFToolStripMenuItem.Size = New System.Drawing.Size(40, 20)
         Me.ODFToolStripMenuItem.Text = "ODF"
